@@ -6,18 +6,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These are command bytes for the macro file, and a wait command is followed by a two-byte
-    ''' value.
-    ''' </summary>
-    Const COMMAND_KEY_DOWN As Integer = &H41
-    Const COMMAND_KEY_UP As Integer = &H40
-    Const COMMAND_WAIT As Integer = &H70
-    ''' <summary>
-    ''' This is written as the two-byte trailer when looping is off.
-    ''' </summary>
-    Const COMMAND_LOOP_OFF As Integer = &HF
-
     Private Sub frmMain_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         'データグリッドフォーマット
         Dim colEvent As New DataGridViewTextBoxColumn
@@ -108,6 +96,39 @@ Partial Public Class frmMain
     '--------------------------------------------------
     '      マクロキーイベント
     '--------------------------------------------------
+    Private Sub Buttons_Click(sender As System.Object, e As System.EventArgs)
+        Dim objButton As Button = CType(sender, Button)
+        Dim objKeySetting As KeySetting = aKeySettings.Find(AddressOf New KeySearch(KeySearch.SEARCH_TYPE.OBJECT_NAME, objButton.Name).Predicate)
+        Dim iInsertRow As Integer
+
+        ' 選択行の下、選択が無ければ末尾に挿入
+        If dgvMacro.SelectedRows.Count > 0 Then
+            iInsertRow = dgvMacro.SelectedRows(0).Index + 1
+        Else
+            iInsertRow = dgvMacro.Rows.Count
+        End If
+
+        ' 押下中のキーはUP、それ以外はDOWNを追加して押下中にする
+        If objButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat Then
+            AddKey(iInsertRow, objKeySetting, LIST_CONFIG_KEY_UP)
+            objButton.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+            objButton.BackColor = SystemColors.Control
+        Else
+            AddKey(iInsertRow, objKeySetting, LIST_CONFIG_KEY_DOWN)
+            objButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            objButton.BackColor = SystemColors.ControlDark
+        End If
+
+        'Wait自動挿入
+        If chkAutoWait.Checked Then
+            iInsertRow += 1
+            AddWait(iInsertRow, Integer.Parse(txtWaitDefault.Text))
+        End If
+
+        SelectOnce(iInsertRow)
+        SetViewCenterRow(iInsertRow)
+    End Sub
+
     Private Sub btnWait_Click(sender As System.Object, e As System.EventArgs) Handles btnWait.Click
         Dim iInsertRow As Integer
 
@@ -392,6 +413,102 @@ Partial Public Class frmMain
     End Sub
 
     '--------------------------------------------------
+    '       インポート
+    '--------------------------------------------------
+    Private Sub btnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click
+        If ofdImport.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
+
+        Dim aryMacro As Byte() = My.Computer.FileSystem.ReadAllBytes(ofdImport.FileName)
+        Dim aRows As List(Of Object()) = ReadMacroCommands(aryMacro)
+
+        If aRows Is Nothing Then
+            MsgBox("マクロファイルの形式が正しくありません。")
+            Exit Sub
+        End If
+
+        txtTitle.Text = Encoding.GetEncoding("Shift-JIS").GetString(aryMacro, 1, aryMacro(0))
+        chkLoop.Checked = (aryMacro(aryMacro.Length - 2) <> COMMAND_LOOP_OFF)
+        chkFireKey.Checked = (aryMacro(aryMacro.Length - 1) = COMMAND_FIREKEY_ON)
+
+        dgvMacro.Rows.Clear()
+        For Each objRow As Object() In aRows
+            If objRow(0) Is Nothing Then
+                AddWait(dgvMacro.Rows.Count, CInt(objRow(1)))
+            Else
+                AddKey(dgvMacro.Rows.Count, CType(objRow(0), KeySetting), CStr(objRow(1)))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads the command bytes into rows: {KeySetting, DOWN/UP} for a key, {Nothing, time} for a
+    ''' wait. Returns Nothing when the file is not of the form export writes.
+    ''' </summary>
+    Private Function ReadMacroCommands(aryMacro As Byte()) As List(Of Object())
+        Dim aRows As New List(Of Object())
+
+        ' タイトル長(1) + タイトル + 長さ(4) + 終端(2以上)
+        If aryMacro.Length < 7 OrElse aryMacro.Length < aryMacro(0) + 7 Then
+            Return Nothing
+        End If
+
+        Dim iPos As Integer = aryMacro(0) + 5
+        If BitConverter.ToUInt32(aryMacro, iPos - 4) <> aryMacro.Length - iPos Then
+            Return Nothing
+        End If
+
+        ' The loop-off trailer is 0F flag, the loop-on trailer B1 80 00 flag.
+        Dim iCommandEnd As Integer
+        If aryMacro(aryMacro.Length - 2) = COMMAND_LOOP_OFF Then
+            iCommandEnd = aryMacro.Length - 2
+        ElseIf aryMacro.Length - 4 >= iPos AndAlso BitConverter.ToUInt16(aryMacro, aryMacro.Length - 4) = COMMAND_LOOP_ON Then
+            iCommandEnd = aryMacro.Length - 4
+        Else
+            Return Nothing
+        End If
+
+        Do While iPos < iCommandEnd
+            Dim iCommand As Integer = aryMacro(iPos)
+            Dim sCode As String
+            Dim objKeySetting As KeySetting
+
+            If iCommand = COMMAND_WAIT Then
+                '待ち時間(上位バイトが先)
+                If iPos + 2 >= iCommandEnd Then
+                    Return Nothing
+                End If
+                aRows.Add(New Object() {Nothing, aryMacro(iPos + 1) * 256 + aryMacro(iPos + 2)})
+                iPos += 3
+            ElseIf iCommand = COMMAND_KEY_DOWN OrElse iCommand = COMMAND_KEY_UP Then
+                'キーイベント
+                If iPos + 1 >= iCommandEnd Then
+                    Return Nothing
+                End If
+                sCode = aryMacro(iPos + 1).ToString("X2")
+                objKeySetting = aKeySettings.Find(AddressOf New KeySearch(KeySearch.SEARCH_TYPE.KEY_CODE, sCode).Predicate)
+                If objKeySetting Is Nothing Then
+                    Return Nothing
+                End If
+                aRows.Add(New Object() {objKeySetting, If(iCommand = COMMAND_KEY_DOWN, LIST_CONFIG_KEY_DOWN, LIST_CONFIG_KEY_UP)})
+                iPos += 2
+            Else
+                'ダウン、アップを一度に指定したキー
+                sCode = aryMacro(iPos).ToString("X2")
+                objKeySetting = aKeySettings.Find(AddressOf New KeySearch(KeySearch.SEARCH_TYPE.KEY_CODE, sCode).Predicate)
+                If objKeySetting Is Nothing OrElse objKeySetting.KeyCode.Length < 2 Then
+                    Return Nothing
+                End If
+                aRows.Add(New Object() {objKeySetting, If(objKeySetting.KeyCode(0) = sCode, LIST_CONFIG_KEY_DOWN, LIST_CONFIG_KEY_UP)})
+                iPos += 1
+            End If
+        Loop
+
+        Return aRows
+    End Function
+
+    '--------------------------------------------------
     '       汎用関数
     '--------------------------------------------------
     Public Sub AddWait(iRow As Integer, iTime As Integer)
@@ -412,6 +529,11 @@ Partial Public Class frmMain
         dgvmConfigCell.Value = iTime.ToString
 
         dgvMacro.Rows.Insert(iRow, newDataRow)
+    End Sub
+
+    Public Sub AddKey(iRow As Integer, objKeySetting As KeySetting, sConfig As String)
+        ' 操作・設定(DOWN/UP)・値(キーコードを":"で連結)の行を挿入
+        dgvMacro.Rows.Insert(iRow, objKeySetting.KeyName, sConfig, String.Join(LIST_VALUE_SEPARATOR, objKeySetting.KeyCode))
     End Sub
 
     Public Sub SetViewCenterRow(iRow As Integer)
