@@ -3,9 +3,11 @@ Public Class ExportImportTests
         Return IO.Path.Combine(Environment.CurrentDirectory, IO.Path.GetRandomFileName() & ".gpr")
     End Function
 
-    ' テスト / A DOWN / Wait 100 / 左クリック DOWN, UP / A UP
+    ' テスト / A DOWN / Wait 100 / 左クリック DOWN, UP / A UP / loop on, fire key on
     Private Shared Sub MakeMacro(frm As Form)
         Ctl(Of TextBox)(frm, "txtTitle").Text = "テスト"
+        Ctl(Of CheckBox)(frm, "chkLoop").Checked = True
+        Ctl(Of CheckBox)(frm, "chkFireKey").Checked = True
         ClickButton(frm, "btnA")
         ClickButton(frm, "btnWait")
         ClickButton(frm, "btnLClick")
@@ -17,8 +19,6 @@ Public Class ExportImportTests
     Public Sub ExportWritesTheMacroBytes()
         Using frm = NewForm()
             MakeMacro(frm)
-            Ctl(Of CheckBox)(frm, "chkLoop").Checked = True
-            Ctl(Of CheckBox)(frm, "chkFireKey").Checked = True
             Dim sPath As String = NewPath()
             Assert.Equal(0, ClickWithDialogs(frm, "btnExport", "エクスポート", sPath))
             Assert.Equal(New Byte() {6, &H83, &H65, &H83, &H58, &H83, &H67, 13, 0, 0, 0,
@@ -31,8 +31,9 @@ Public Class ExportImportTests
             Ctl(Of CheckBox)(frm, "chkFireKey").Checked = False
             sPath = NewPath()
             ClickWithDialogs(frm, "btnExport", "エクスポート", sPath)
-            Assert.Equal(New Byte() {11, 0, 0, 0, &H40, &H4}, IO.File.ReadAllBytes(sPath).Skip(7).Take(6).ToArray)
-            Assert.Equal(New Byte() {&HF, 0}, IO.File.ReadAllBytes(sPath).Skip(20).ToArray)
+            Dim aryFile As Byte() = IO.File.ReadAllBytes(sPath)
+            Assert.Equal(New Byte() {11, 0, 0, 0, &H40, &H4}, aryFile.Skip(7).Take(6).ToArray)
+            Assert.Equal(New Byte() {&HF, 0}, aryFile.Skip(20).ToArray)
         End Using
     End Sub
 
@@ -53,8 +54,6 @@ Public Class ExportImportTests
     Public Sub ImportReadsBackAnExportedMacro()
         Using frm = NewForm()
             MakeMacro(frm)
-            Ctl(Of CheckBox)(frm, "chkLoop").Checked = True
-            Ctl(Of CheckBox)(frm, "chkFireKey").Checked = True
             Dim aBefore As String() = Rows(frm)
             Dim sPath As String = NewPath()
             ClickWithDialogs(frm, "btnExport", "エクスポート", sPath)
