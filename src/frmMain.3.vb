@@ -173,7 +173,8 @@ Partial Public Class frmMain
 
         ' Wait times stay within 1..65535 so they fit the two-byte field at export. An empty or
         ' out-of-range entry restores the value captured when editing began.
-        If dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value = "" OrElse Integer.Parse(CStr(dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value)) < 1 OrElse Integer.Parse(CStr(dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value)) > 65535 Then
+        Dim iWaitTime As Integer
+        If dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value = "" OrElse Not Integer.TryParse(CStr(dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value), iWaitTime) OrElse iWaitTime < 1 OrElse iWaitTime > 65535 Then
             dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value = sWaitTimeOldValue
         Else
             ' The accepted time is copied to every selected wait row, so one edit sets several
@@ -586,7 +587,8 @@ Partial Public Class frmMain
 
     Private Sub txtAutoWait_LostFocus(sender As Object, e As EventArgs) Handles txtWaitDefault.LostFocus
         ' This uses the same 1..65535 range as wait cells because this value seeds new wait rows.
-        If txtWaitDefault.Text = "" OrElse Integer.Parse(txtWaitDefault.Text) < 1 OrElse Integer.Parse(txtWaitDefault.Text) > 65535 Then
+        Dim iWaitTime As Integer
+        If txtWaitDefault.Text = "" OrElse Not Integer.TryParse(txtWaitDefault.Text, iWaitTime) OrElse iWaitTime < 1 OrElse iWaitTime > 65535 Then
             txtWaitDefault.Text = sWaitTimeOldValue
         End If
     End Sub
