@@ -27,11 +27,11 @@ Public Class KeySearch
             Case SEARCH_TYPE.OBJECT_NAME : Return String.Equals(oItem.ObjectName, CStr(Value), Me.Option)
             Case SEARCH_TYPE.KEY_NAME : Return String.Equals(oItem.KeyName, CStr(Value), Me.Option)
             Case SEARCH_TYPE.KEY_CODE
-                Dim VR As String
+                Dim sKeyCode As String
                 ' KeyCode must not be Nothing here.
-                For Each VR In oItem.KeyCode
+                For Each sKeyCode In oItem.KeyCode
                     ' A match on any one code is enough, and the loop stops at the first.
-                    If String.Equals(VR, CStr(Value), [Option]) Then Return True
+                    If String.Equals(sKeyCode, CStr(Value), [Option]) Then Return True
                 Next
                 Return False
         End Select

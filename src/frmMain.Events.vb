@@ -370,9 +370,9 @@ Partial Public Class frmMain
 
                     ' The wait value follows its command byte big-endian on a little-endian host,
                     ' unlike the length field. For example, a wait of 100 becomes 70 00 64.
-                    Dim hoge As Byte() = BitConverter.GetBytes(CUShort(intMacroDataValue))
-                    Array.Reverse(hoge)
-                    objMacroCmd.AddRange(hoge)
+                    Dim aryWaitTime As Byte() = BitConverter.GetBytes(CUShort(intMacroDataValue))
+                    Array.Reverse(aryWaitTime)
+                    objMacroCmd.AddRange(aryWaitTime)
                 End If
             Next
 
@@ -597,8 +597,8 @@ Partial Public Class frmMain
     '       その他のイベント
     '--------------------------------------------------
     Private Sub tsmResetKeyboard_Click(sender As System.Object, e As System.EventArgs) Handles tsmResetKeyboard.Click
-        For Each tphkTab As TabPage In tabMain.TabPages
-            For Each objKeyButton In tphkTab.Controls
+        For Each objTabPage As TabPage In tabMain.TabPages
+            For Each objKeyButton In objTabPage.Controls
                 Try
                     ' The exact type match means controls derived from Button are not reset. Flat
                     ' buttons go back to Standard style and the default colour.
