@@ -15,7 +15,7 @@ Partial Public Class frmMain
         '列ヘッダ
         colEvent.Name = LIST_HEADER_NAME_EVENT
         colConfig.Name = LIST_HEADER_NAME_CONFIG
-        colValue.Name = "値"
+        colValue.Name = LIST_HEADER_NAME_VALUE
 
         'ソート不可
         colEvent.SortMode = DataGridViewColumnSortMode.NotSortable
@@ -180,8 +180,8 @@ Partial Public Class frmMain
             ' The accepted time is copied to every selected wait row, so one edit sets several
             ' waits. Key rows are skipped because their value cell is not empty.
             For Each objRow As DataGridViewRow In dgvMacro.SelectedRows
-                If objRow.Cells(2).Value = "" Then
-                    objRow.Cells(1).Value = dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value
+                If objRow.Cells(COLUMN_NUMBER_VALUE).Value = "" Then
+                    objRow.Cells(COLUMN_NUMBER_CONFIG).Value = dgvMacro.Item(e.ColumnIndex, e.RowIndex).Value
                 End If
             Next
         End If
@@ -333,15 +333,15 @@ Partial Public Class frmMain
                 Dim intMacroDataValue As Integer
 
                 'キーイベント
-                If objRow.Cells(2).Value <> "" Then
+                If objRow.Cells(COLUMN_NUMBER_VALUE).Value <> "" Then
                     ' A value containing ":" holds separate down and up codes, and the DOWN/UP
                     ' setting picks which half is emitted.
-                    If objRow.Cells(2).Value.ToString.IndexOf(":") = -1 Then
-                        intMacroDataValue = Integer.Parse(CStr(objRow.Cells(2).Value), Globalization.NumberStyles.AllowHexSpecifier)
+                    If objRow.Cells(COLUMN_NUMBER_VALUE).Value.ToString.IndexOf(LIST_VALUE_SEPARATOR) = -1 Then
+                        intMacroDataValue = Integer.Parse(CStr(objRow.Cells(COLUMN_NUMBER_VALUE).Value), Globalization.NumberStyles.AllowHexSpecifier)
 
-                        If objRow.Cells(1).Value = LIST_CONFIG_KEY_DOWN Then
+                        If objRow.Cells(COLUMN_NUMBER_CONFIG).Value = LIST_CONFIG_KEY_DOWN Then
                             intMacroDataCommand = COMMAND_KEY_DOWN
-                        ElseIf objRow.Cells(1).Value = LIST_CONFIG_KEY_UP Then
+                        ElseIf objRow.Cells(COLUMN_NUMBER_CONFIG).Value = LIST_CONFIG_KEY_UP Then
                             intMacroDataCommand = COMMAND_KEY_UP
                         Else
                             MsgBox("不正な設定")
@@ -351,10 +351,10 @@ Partial Public Class frmMain
                         objMacroCmd.Add(CByte(intMacroDataCommand))
                     Else
                         'ダウン、アップを一度に指定
-                        If objRow.Cells(1).Value = LIST_CONFIG_KEY_DOWN Then
-                            intMacroDataValue = Integer.Parse(objRow.Cells(2).Value.ToString.Split(CChar(":"))(0), Globalization.NumberStyles.AllowHexSpecifier)
-                        ElseIf objRow.Cells(1).Value = LIST_CONFIG_KEY_UP Then
-                            intMacroDataValue = Integer.Parse(objRow.Cells(2).Value.ToString.Split(CChar(":"))(1), Globalization.NumberStyles.AllowHexSpecifier)
+                        If objRow.Cells(COLUMN_NUMBER_CONFIG).Value = LIST_CONFIG_KEY_DOWN Then
+                            intMacroDataValue = Integer.Parse(objRow.Cells(COLUMN_NUMBER_VALUE).Value.ToString.Split(CChar(LIST_VALUE_SEPARATOR))(0), Globalization.NumberStyles.AllowHexSpecifier)
+                        ElseIf objRow.Cells(COLUMN_NUMBER_CONFIG).Value = LIST_CONFIG_KEY_UP Then
+                            intMacroDataValue = Integer.Parse(objRow.Cells(COLUMN_NUMBER_VALUE).Value.ToString.Split(CChar(LIST_VALUE_SEPARATOR))(1), Globalization.NumberStyles.AllowHexSpecifier)
                         Else
                             MsgBox("不正な設定")
                             Exit Sub
@@ -364,7 +364,7 @@ Partial Public Class frmMain
                 Else
                     '待ち時間
                     intMacroDataCommand = COMMAND_WAIT
-                    intMacroDataValue = Integer.Parse(CStr(objRow.Cells(1).Value))
+                    intMacroDataValue = Integer.Parse(CStr(objRow.Cells(COLUMN_NUMBER_CONFIG).Value))
 
                     objMacroCmd.Add(CByte(intMacroDataCommand))
 
@@ -396,7 +396,7 @@ Partial Public Class frmMain
                 ' Trailer bytes are written in BitConverter order. The last byte of either trailer
                 ' is then overwritten with the fire-key flag, so on a little-endian host they end
                 ' as B1 80 00 flag or 0F flag.
-                objmacro.AddRange(BitConverter.GetBytes(&H80B1UI))
+                objmacro.AddRange(BitConverter.GetBytes(CUInt(COMMAND_LOOP_ON)))
             Else
                 objmacro.AddRange(BitConverter.GetBytes(CUShort(COMMAND_LOOP_OFF)))
             End If
@@ -404,9 +404,9 @@ Partial Public Class frmMain
             If chkFireKey.Checked Then
                 ' This overwrites the last trailer byte instead of appending one, so the length
                 ' written above stays correct.
-                objmacro(objmacro.Count - 1) = &H1
+                objmacro(objmacro.Count - 1) = COMMAND_FIREKEY_ON
             Else
-                objmacro(objmacro.Count - 1) = &H0
+                objmacro(objmacro.Count - 1) = COMMAND_FIREKEY_OFF
             End If
 
             My.Computer.FileSystem.WriteAllBytes(sfdExport.FileName, objmacro.ToArray, False)
