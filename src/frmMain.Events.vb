@@ -290,7 +290,7 @@ Partial Public Class frmMain
             '選択行を一つ下げて追加
             dgvMacro.Rows.Insert(iRowIndex + 2, CType(aSelectedNewTable(iRowIndex), DataGridViewRow))
             '一つ上がった行を保持
-            aSelectedNewTable(iRowIndex) = CType(dgvMacro.Rows(iRowIndex + 2), DataGridViewRow)
+            aSelectedNewTable(iRowIndex) = dgvMacro.Rows(iRowIndex + 2)
             '元の行を削除
             dgvMacro.Rows.Remove(CType(aSelectedOldTable(iRowIndex), DataGridViewRow))
         Next
