@@ -570,7 +570,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub txtAutoWait_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtWaitDefault.KeyPress
+    Private Sub txtWaitDefault_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtWaitDefault.KeyPress
         Select Case e.KeyChar
             Case ChrW(Keys.Back)
             Case "0"c To "9"c
@@ -579,13 +579,13 @@ Partial Public Class frmMain
         End Select
     End Sub
 
-    Private Sub txtAutoWait_GotFocus(sender As Object, e As EventArgs) Handles txtWaitDefault.GotFocus
+    Private Sub txtWaitDefault_GotFocus(sender As Object, e As EventArgs) Handles txtWaitDefault.GotFocus
         ' This shares sWaitTimeOldValue with the grid's wait editor, and each sets it when its own
         ' edit starts.
         sWaitTimeOldValue = txtWaitDefault.Text
     End Sub
 
-    Private Sub txtAutoWait_LostFocus(sender As Object, e As EventArgs) Handles txtWaitDefault.LostFocus
+    Private Sub txtWaitDefault_LostFocus(sender As Object, e As EventArgs) Handles txtWaitDefault.LostFocus
         ' This uses the same 1..65535 range as wait cells because this value seeds new wait rows.
         Dim iWaitTime As Integer
         If txtWaitDefault.Text = "" OrElse Not Integer.TryParse(txtWaitDefault.Text, iWaitTime) OrElse iWaitTime < 1 OrElse iWaitTime > 65535 Then
